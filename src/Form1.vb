@@ -51,9 +51,10 @@ Public Class Form1
             writer5.Close()
         Else
             MsgBox("Please chose a correct Editor Mode!")
+            Exit Sub
         End If
 
-        ' Keyed on mode rather than ComboBox1.Text, and mode is set only in ComboBox1_TextChanged.
+        ' Reached only with a correct ComboBox1.Text, for which ComboBox1_TextChanged has set mode.
         If mode = "MAP" Then
             ' Writes two records that share MAPSERIALTEXT: a ShineNPC gate placed on the source
             ' map and a LinkTable row pointing to the target map. The serial is what ties the two
