@@ -43,6 +43,7 @@ Public Class Form1Tests
         Return shown
     End Function
 
+    ' The file's lines, blank ones left out: Add writes one before the records it adds.
     Private Shared Function Lines(text As String) As String()
         Return text.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
     End Function
