@@ -7,9 +7,8 @@ Public Class Form1
             Dim reader As New System.IO.StreamReader("NPC.txt")
             Dim l As New List(Of String)
             Dim count As Integer
-            Dim text As String
             While Not reader.EndOfStream
-                text = reader.ReadLine
+                reader.ReadLine()
                 count += 1
             End While
             reader.BaseStream.Position = 0
@@ -33,9 +32,8 @@ Public Class Form1
             Dim reader5 As New System.IO.StreamReader("NPC.txt")
             Dim l5 As New List(Of String)
             Dim count5 As Integer
-            Dim text5 As String
             While Not reader5.EndOfStream
-                text5 = reader5.ReadLine
+                reader5.ReadLine()
                 count5 += 1
             End While
             reader5.BaseStream.Position = 0
