@@ -29,24 +29,24 @@ Public Class Form1
                 My.Computer.FileSystem.WriteAllText("NPC.txt", vbCrLf & vbTab & vbTab & "#recordin" & vbTab & "ShineNPC" & vbTab & NPCInxText.Text & vbTab & NpcMapText.Text & vbTab & NpcMapXText.Text & vbTab & NpcMapYText.Text & vbTab & NpcZCoordText.Text & vbTab & "1" & vbTab & "Merchant" & vbTab & NpcTypeBox.Text, True)
             End If
         ElseIf ComboBox1.Text = "Map Link Gate Editor" Then
-            Dim reader5 As New System.IO.StreamReader("NPC.txt")
-            Dim l5 As New List(Of String)
-            Dim count5 As Integer
-            While Not reader5.EndOfStream
-                reader5.ReadLine()
-                count5 += 1
+            Dim reader As New System.IO.StreamReader("NPC.txt")
+            Dim l As New List(Of String)
+            Dim count As Integer
+            While Not reader.EndOfStream
+                reader.ReadLine()
+                count += 1
             End While
-            reader5.BaseStream.Position = 0
-            For x5 = 1 To count5 - 1
-                l5.Add(reader5.ReadLine) ' copy all lines except the ones to delete 
+            reader.BaseStream.Position = 0
+            For x = 1 To count - 1
+                l.Add(reader.ReadLine) ' copy all lines except the ones to delete 
             Next
-            reader5.Close()
+            reader.Close()
             ' Write out the list to the new file 
-            Dim writer5 As New System.IO.StreamWriter("NPC.txt")
-            For i5 = 0 To l5.Count - 1
-                writer5.WriteLine(l5(i5))
+            Dim writer As New System.IO.StreamWriter("NPC.txt")
+            For i = 0 To l.Count - 1
+                writer.WriteLine(l(i))
             Next
-            writer5.Close()
+            writer.Close()
         Else
             MsgBox("Please chose a correct Editor Mode!")
             Exit Sub
