@@ -5,7 +5,7 @@ Public Class Form1
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         If ComboBox1.Text = "NPC Editor" Then
             Dim reader As New System.IO.StreamReader("NPC.txt")
-            Dim l As New List(Of String)
+            Dim lines As New List(Of String)
             Dim count As Integer
             While Not reader.EndOfStream
                 reader.ReadLine()
@@ -13,13 +13,13 @@ Public Class Form1
             End While
             reader.BaseStream.Position = 0
             For x = 1 To count - 1
-                l.Add(reader.ReadLine) ' copy all lines except the ones to delete 
+                lines.Add(reader.ReadLine) ' copy all lines except the ones to delete 
             Next
             reader.Close()
             ' Write out the list to the new file 
             Dim writer As New System.IO.StreamWriter("NPC.txt")
-            For i = 0 To l.Count - 1
-                writer.WriteLine(l(i))
+            For i = 0 To lines.Count - 1
+                writer.WriteLine(lines(i))
             Next
             writer.Close()
 
@@ -30,7 +30,7 @@ Public Class Form1
             End If
         ElseIf ComboBox1.Text = "Map Link Gate Editor" Then
             Dim reader As New System.IO.StreamReader("NPC.txt")
-            Dim l As New List(Of String)
+            Dim lines As New List(Of String)
             Dim count As Integer
             While Not reader.EndOfStream
                 reader.ReadLine()
@@ -38,13 +38,13 @@ Public Class Form1
             End While
             reader.BaseStream.Position = 0
             For x = 1 To count - 1
-                l.Add(reader.ReadLine) ' copy all lines except the ones to delete 
+                lines.Add(reader.ReadLine) ' copy all lines except the ones to delete 
             Next
             reader.Close()
             ' Write out the list to the new file 
             Dim writer As New System.IO.StreamWriter("NPC.txt")
-            For i = 0 To l.Count - 1
-                writer.WriteLine(l(i))
+            For i = 0 To lines.Count - 1
+                writer.WriteLine(lines(i))
             Next
             writer.Close()
         Else
