@@ -13,7 +13,7 @@ Public Class Form1
             End While
             reader.BaseStream.Position = 0
             For x = 1 To count - 1
-                lines.Add(reader.ReadLine) ' copy all lines except the ones to delete 
+                lines.Add(reader.ReadLine) ' copy all lines except the last, the "#END"
             Next
             reader.Close()
             ' Write out the list to the new file 
@@ -38,7 +38,7 @@ Public Class Form1
             End While
             reader.BaseStream.Position = 0
             For x = 1 To count - 1
-                lines.Add(reader.ReadLine) ' copy all lines except the ones to delete 
+                lines.Add(reader.ReadLine) ' copy all lines except the last, the "#END"
             Next
             reader.Close()
             ' Write out the list to the new file 
