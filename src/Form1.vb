@@ -1,5 +1,4 @@
 Public Class Form1
-    Dim end1 As String
     Dim mode As String
     Public WithEvents downloader As New System.Net.WebClient
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
